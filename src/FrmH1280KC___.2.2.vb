@@ -2,7 +2,7 @@
 ''' Settings screen for the CSV import; it stays open only when the supervisor password matches on
 ''' first show.
 ''' </summary>
-Public Class FrmH1280KC_設定
+Partial Public Class FrmH1280KC_設定
     ''' <summary>
     ''' Index 0 is never written. Slots 1 to 24 copy each function key's enabled state after setup.
     ''' </summary>
