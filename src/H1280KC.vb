@@ -350,7 +350,7 @@ Partial Public Class FrmH1280KC_変更
 
 
                 If gobjCommDB.mstrCSV_Raed_Name <> Nothing Then
-                    intPos = .FileName.LastIndexOf("\")            'フォルダ名を除外するため、右より"\"の位置を求める
+                    intPos = .FileName.LastIndexOf(System.IO.Path.DirectorySeparatorChar)   'フォルダ名を除外するため、右より区切り文字の位置を求める
                     strWork = .FileName.Substring(intPos + 1)       'File名 取り出し
 
                     ' The expected name is used as a Like pattern, so "*" matches any text. Both

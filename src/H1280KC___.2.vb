@@ -485,9 +485,9 @@ Partial Public Class FrmH1280KC_変更
                 If gobjCommDB.mstrCSV_Write_Name = vbNullString Then
 
                 Else
-                    ' The name and folder are split at the last backslash; the folder part keeps
-                    ' its trailing backslash.
-                    intReply = .FileName.LastIndexOf("\")
+                    ' The name and folder are split at the last directory separator; the folder part keeps
+                    ' its trailing separator.
+                    intReply = .FileName.LastIndexOf(System.IO.Path.DirectorySeparatorChar)
                     strFileNm = .FileName.Substring(intReply + 1)
                     ' Both sides are upper-cased, so the pattern match ignores case. A name that
                     ' does not match gets the H1280KC_ prefix: abc.xml becomes H1280KC_abc.xml and

@@ -12,6 +12,7 @@ Module 画面操作
 
     Private mque応答 As New Queue(Of Object)
     Private WithEvents mtim応答 As Timer
+    Private mdlg応答済 As FileDialog
 
     Private Const C_Flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
 
@@ -26,6 +27,20 @@ Module 画面操作
         frm.Show()
         sub待つ()
         Return frm
+    End Function
+
+    ''' <summary>
+    ''' 画面の内容（名称、種別、フラグ、商品コード自動、各行の取込・列・比較）
+    ''' </summary>
+    Public Function fnc画面(ByVal frm As FrmH1280KC_変更) As String
+        Return String.Join("|", {frm.txtName.Text, frm.txtSyubetu_Nm.Text, frm.ChkSyobetu.Checked, frm.ChkHeder.Checked, gchkSyohnAuto.Checked}.
+            Concat(Enumerable.Range(2, gintSyohn_Max - 1).Select(Function(i) gChkT(i).Checked & "," & gtxtC(i).Text & "," & gchkM(i).Checked)))
+    End Function
+
+    Public Function fnc作業フォルダ() As String
+        Dim strPath As String = IO.Path.Combine(IO.Path.GetTempPath(), "H1280KC_" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(strPath)
+        Return strPath
     End Function
 
     Public Sub sub応答(ParamArray objAnswer() As Object)
@@ -49,6 +64,7 @@ Module 画面操作
 
     Private Sub mtim応答_Tick(sender As Object, e As EventArgs) Handles mtim応答.Tick
         Dim objAnswer As Object
+        Dim btn As Button
 
         For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
             If frm.GetType().Name = "MessageBoxForm" Then
@@ -63,14 +79,18 @@ Module 画面操作
         Next
 
         For Each dlg As FileDialog In {gobjReadFD, gobjWriteFD}
-            If dlg IsNot Nothing AndAlso DirectCast(GetType(FileDialog).GetField("form", C_Flags).GetValue(dlg), Form).Visible Then
+            ' 応答したダイアログには、閉じるまで二度は応答しない
+            If dlg IsNot Nothing AndAlso dlg IsNot mdlg応答済 AndAlso DirectCast(GetType(FileDialog).GetField("form", C_Flags).GetValue(dlg), Form).Visible Then
+                mdlg応答済 = dlg
                 objAnswer = fnc応答(Nothing)
                 If objAnswer Is Nothing Then
-                    DirectCast(GetType(FileDialog).GetField("cancelButton", C_Flags).GetValue(dlg), Button).PerformClick()
+                    btn = GetType(FileDialog).GetField("cancelButton", C_Flags).GetValue(dlg)
                 Else
                     DirectCast(GetType(FileDialog).GetField("fileNameComboBox", C_Flags).GetValue(dlg), ComboBox).Text = objAnswer
-                    DirectCast(GetType(FileDialog).GetField("openSaveButton", C_Flags).GetValue(dlg), Button).PerformClick()
+                    btn = GetType(FileDialog).GetField("openSaveButton", C_Flags).GetValue(dlg)
                 End If
+                ' 押した後に出るメッセージにも応答できるよう、この Tick が終わってから押す
+                btn.BeginInvoke(New MethodInvoker(AddressOf btn.PerformClick))
                 Return
             End If
         Next
