@@ -77,9 +77,9 @@ Partial Public Class FrmH1280KC_変更
                 ' F12 (123) becomes 12.
                 CntFP.cntFkey_Down_Chk(e.KeyCode - 111)
             Case Keys.Up
-                ' The Up key wraps from the first row to row 74, and the Down key wraps from row
+                ' The Up key wraps from row 2 to row 74, and the Down key wraps from row
                 ' 74 back to row 2.
-                If CInt(Me.ActiveControl.Tag) >= 2 Then
+                If CInt(Me.ActiveControl.Tag) > 2 Then
                     gtxtC(CInt(Me.ActiveControl.Tag) - 1).Focus()
                 Else
                     gtxtC(74).Focus()

@@ -51,6 +51,20 @@ Module 画面操作
         mtim応答.Start()
     End Sub
 
+    ''' <summary>
+    ''' 画面でキーを押す
+    ''' </summary>
+    Public Sub sub押す(ByVal frm As Form, ByVal key As Keys)
+        Dim ctl As Control = If(frm.ActiveControl, frm)
+        Dim msg As Message = Message.Create(ctl.Handle, &H100, New IntPtr(key), IntPtr.Zero)   'WM_KEYDOWN
+
+        ' メッセージループと同じく、前処理されなければコントロールに送る
+        If Not ctl.PreProcessMessage(msg) Then
+            GetType(Control).GetMethod("WndProc", C_Flags).Invoke(ctl, {msg})
+        End If
+        sub待つ()
+    End Sub
+
     Public Sub sub待つ()
         For intI As Integer = 1 To 20
             Application.DoEvents()
