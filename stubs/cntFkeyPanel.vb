@@ -90,20 +90,22 @@ Namespace cntFkeyPanel
         End Sub
 
         ''' <summary>
-        ''' 親フォームに見えている幅にキーを並べる（4 キーごとに間隔をあける）
+        ''' 親フォームに見えている範囲にキーを並べる（4 キーごとに間隔をあける）
         ''' </summary>
         Private Sub subKey_Layout()
             Dim intWidth As Integer = Width
+            Dim intHeight As Integer = Height
             Dim intW, intH As Integer
 
             If Parent IsNot Nothing Then
                 intWidth = Math.Min(Width, Parent.ClientSize.Width - Left)
+                intHeight = Math.Min(Height, Parent.ClientSize.Height - Top)
             End If
             intW = (intWidth - 12) \ C_Key数
-            intH = Height \ 3
+            intH = intHeight \ 3
             mlblMsg.SetBounds(4, 0, intWidth - 8, intH)
             For intI As Integer = 1 To C_Key数
-                mbtnKey(intI).SetBounds(2 + (intI - 1) * intW + ((intI - 1) \ 4) * 4, intH, intW - 4, Height - intH - 4)
+                mbtnKey(intI).SetBounds(2 + (intI - 1) * intW + ((intI - 1) \ 4) * 4, intH, intW - 4, intHeight - intH - 4)
             Next
         End Sub
 
