@@ -222,9 +222,9 @@ Partial Public Class FrmH1280KC_変更
         strWork = gudt項目Data(intI).strDummy & ","
         strWork = strWork & Trim(gudt項目Data(intI).strName) & ","
         strWork = strWork & Format(gChkT(intI).Checked * -1, "0000") & ","
-        ' CInt throws if the column box is empty or not numeric. The column is stored as three
+        ' An empty or non-numeric column box is stored as column 0. The column is stored as three
         ' digits, for example 7 becomes "007".
-        strWork = strWork & Format(CInt(gtxtC(intI).Text), "000") & ","
+        strWork = strWork & Format(Val(gtxtC(intI).Text), "000") & ","
         strWork = strWork & Format(gchkM(intI).Checked * -1, "0000") & ","
         strWork = strWork & Format(gudt項目Data(intI).intNumeric, "0000") & ","
         strWork = strWork & Format(gudt項目Data(intI).intZero, "0000") & ","

@@ -45,12 +45,11 @@ Partial Public Class FrmH1280KC_変更
         CntFP.mcntFPcolBColor(9) = gcolB削除
         CntFP.mcntFPcolFColor(9) = gcolF削除
 
-        ' Slot 5 carries the F10 label, and the key handler treats it as Case 5.
-        CntFP.mcntFPintF_FUNC(5) = True
-        CntFP.mcntFPstrL_NAME(5) = "F10"
-        CntFP.mcntFPstrB_NAME(5) = "初期化"
-        CntFP.mcntFPcolBColor(5) = Color.LightGray
-        CntFP.mcntFPcolFColor(5) = Color.Black
+        CntFP.mcntFPintF_FUNC(C_F初期化) = True
+        CntFP.mcntFPstrL_NAME(C_F初期化) = "F10"
+        CntFP.mcntFPstrB_NAME(C_F初期化) = "初期化"
+        CntFP.mcntFPcolBColor(C_F初期化) = Color.LightGray
+        CntFP.mcntFPcolFColor(C_F初期化) = Color.Black
 
         CntFP.mcntFPintF_FUNC(C_F確定) = True
         CntFP.mcntFPstrL_NAME(C_F確定) = "F12"
@@ -59,7 +58,7 @@ Partial Public Class FrmH1280KC_変更
         CntFP.mcntFPcolFColor(C_F確定) = Color.DarkGreen
 
         ' This copies the panel's enabled flags into Fkey, which has slots 1 to 24. sub処理開始 then
-        ' overrides slots 1, 3, 5, 8, 9 and 12.
+        ' overrides slots 1, 3, 8, 9, 10 and 12.
         For intControl As Integer = 1 To 24
             Fkey(intControl) = CntFP.mcntFPintF_FUNC(intControl)
         Next
@@ -125,7 +124,7 @@ Partial Public Class FrmH1280KC_変更
             Case 9  '  WF_F09 書出
                 bln処理結果 = Fnc定義書出処理_Main()
                 Me.Refresh()
-            Case 5  '  WF_F10
+            Case C_F初期化  '  WF_F10
                 sub初期化_Disp()
                 Me.Refresh()
             Case C_F確定  '  WF_F12
@@ -171,8 +170,9 @@ Partial Public Class FrmH1280KC_変更
 
         For inti = 2 To gintSyohn_Max
             If gChkT(inti).Checked = True Then
-                ' A column of 0 only raises a warning; the definition can still be confirmed.
-                If CInt(gtxtC(inti).Text) = 0 Then
+                ' A column of 0, or an empty box, only raises a warning; the definition can still be
+                ' confirmed.
+                If Val(gtxtC(inti).Text) = 0 Then
                     '0印刷の場合、項目無効
                     MsgBox(glblM(inti).Text & " 列 ０ は、無視されます。")
                 Else
@@ -180,7 +180,7 @@ Partial Public Class FrmH1280KC_変更
                     For intJ = inti + 1 To gintSyohn_Max
                         If inti <> intJ Then
                             If gChkT(intJ).Checked = True Then
-                                If CInt(gtxtC(inti).Text) = CInt(gtxtC(intJ).Text) Then
+                                If Val(gtxtC(inti).Text) = Val(gtxtC(intJ).Text) Then
                                     MsgBoxResult = MsgBox(glblM(inti).Text & " と " & glblM(intJ).Text _
                                                           & "が、同一列を参照しています。", MsgBoxStyle.OkCancel)
                                     If MsgBoxResult = Microsoft.VisualBasic.MsgBoxResult.Cancel Then
@@ -208,14 +208,14 @@ Partial Public Class FrmH1280KC_変更
             '戻るのみ
             Fkey(1) = True
             Fkey(3) = False
-            Fkey(5) = False
+            Fkey(C_F初期化) = False
             Fkey(8) = False      '' 読込
             Fkey(9) = False      '' 書出
             Fkey(C_F確定) = False
         Else
             Fkey(1) = True
             Fkey(3) = True
-            Fkey(5) = True
+            Fkey(C_F初期化) = True
             Fkey(8) = True      '' 読込
             Fkey(9) = True      '' 書出
             Fkey(C_F確定) = True
@@ -308,7 +308,7 @@ Partial Public Class FrmH1280KC_変更
         For inti = 2 To gintSyohn_Max
             With gudt項目Data(inti)
                 .intFlag = gChkT(inti).Checked * -1
-                .intColam = gtxtC(inti).Text
+                .intColam = Val(gtxtC(inti).Text)
                 .intCheck = gchkM(inti).Checked * -1
 
                 ' Some rows switch a different mbln有効 slot, such as row 103 setting slot 108. Rows

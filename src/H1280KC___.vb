@@ -31,13 +31,13 @@ Partial Public Class FrmH1280KC_変更
 #End Region
 
     ''' <summary>
-    ''' These values are function key numbers: 1 for back, 3 for cancel, 5 for reset, 8 for load, 9
-    ''' for export and 12 for confirm. Keys 2, 4, 6, 7, 10 and 11 have no constant here. A Const in
+    ''' These values are function key numbers: 1 for back, 3 for cancel, 8 for load, 9 for export, 10
+    ''' for reset and 12 for confirm. Keys 2, 4, 5, 6, 7 and 11 have no constant here. A Const in
     ''' a class with no access modifier is Private, so these are visible only inside this form.
     ''' </summary>
     Const C_F戻る As Integer = 1
     Const C_F中止 As Integer = 3
-    Const C_F初期化 As Integer = 5
+    Const C_F初期化 As Integer = 10
     Const C_F読込 As Integer = 8
     Const C_F書出 As Integer = 9
 

@@ -612,7 +612,7 @@ Partial Public Class FrmH1280KC_変更
         End If
 
         If hXml画面定義.Xml売価込2_K2 = Nothing Then
-            strWk動的帳票ヘッダー定義 = "Dummy,          " & "売価2_税2(税込)" & ",0001,119,00000,001,0000,0011,,"
+            strWk動的帳票ヘッダー定義 = "Dummy,          " & "売価2_税2(税込)" & ",0001,121,00000,001,0000,0011,,"
             strSplitWk = Split(strWk動的帳票ヘッダー定義, ",")
             Call sub各項目定義変換処理(strSplitWk, 120)
         Else
@@ -621,7 +621,7 @@ Partial Public Class FrmH1280KC_変更
         End If
 
         If hXml画面定義.Xml売価2_K2 = Nothing Then
-            strWk動的帳票ヘッダー定義 = "Dummy,          " & "売価2_税2(税抜）" & ",0001,120,00000,001,0000,0011,,"
+            strWk動的帳票ヘッダー定義 = "Dummy,          " & "売価2_税2(税抜）" & ",0001,122,00000,001,0000,0011,,"
             strSplitWk = Split(strWk動的帳票ヘッダー定義, ",")
             Call sub各項目定義変換処理(strSplitWk, 121)
         Else

@@ -17,6 +17,8 @@ Public Class 定義ファイルTests
         gChkT(5).Checked = False
         gchkSyohnAuto.Checked = True
         str書出し前 = fnc画面(frm)
+        ' 空の列は列 0 として書く
+        gtxtC(4).Text = ""
 
         ' 接頭辞のない abc.xml は H1280KC_abc.xml に書く（作成の確認、登録しました）
         sub応答(IO.Path.Combine(strPath, "abc.xml"), DialogResult.OK, DialogResult.OK)
@@ -26,7 +28,7 @@ Public Class 定義ファイルTests
         Assert.Contains("encoding=""shift_jis""", frm.Shift_JIS.GetString(IO.File.ReadAllBytes(strFile)))
         Assert.Contains("試験定義", frm.Shift_JIS.GetString(IO.File.ReadAllBytes(strFile)))
 
-        frm.CntFP.cntFkey_Down_Chk(5)
+        frm.CntFP.cntFkey_Down_Chk(10)
         Assert.NotEqual(str書出し前, fnc画面(frm))
 
         sub応答(strFile)

@@ -9,14 +9,15 @@ Public Class 定義変更Tests
         gChkT(2).Checked = True
         gtxtC(2).Text = "7"
         gChkT(4).Checked = True
+        gtxtC(4).Text = ""
         gChkT(103).Checked = True
-        gtxtC(103).Text = "8"
+        gtxtC(103).Text = "2"
 
         sub応答()
         sub押す(frm, Keys.F12)
-        ' 列 0 の取込行は警告、同じ列の取込行（既定の 118 と 120）は確認
+        ' 列 0 か空の取込行は警告、同じ列の取込行は確認
         Assert.Contains("サブ : 列 ０ は、無視されます。", gcolメッセージ)
-        Assert.Contains("売価1_税2(税込) : と 売価2_税2(税込) :が、同一列を参照しています。", gcolメッセージ)
+        Assert.Contains("漢字 : と 免税区分 :が、同一列を参照しています。", gcolメッセージ)
         Assert.True(frm.gblnSetFlag)
         Assert.False(frm.Visible)
 
@@ -34,7 +35,8 @@ Public Class 定義変更Tests
     Public Sub F12確定は同一列の確認を取り消すと確定しない()
         Dim frm As FrmH1280KC_変更 = fnc変更画面_表示()
 
-        gtxtC(2).Text = "7"
+        gChkT(2).Checked = True
+        gtxtC(2).Text = "2"
         sub応答(DialogResult.Cancel)
         sub押す(frm, Keys.F12)
         Assert.Equal("定義エラーの為、確定できません。", gcolメッセージ.Last())
@@ -50,8 +52,10 @@ Public Class 定義変更Tests
         Dim str表示 As String = fnc画面(frm)
 
         gchkSyohnAuto.Checked = True
-        ' F10 初期化はキー 5
+        ' F5 は何もしない
         sub押す(frm, Keys.F5)
+        Assert.True(gchkSyohnAuto.Checked)
+        sub押す(frm, Keys.F10)
         For inti As Integer = 2 To gintSyohn_Max
             Assert.Equal(inti = 3, gChkT(inti).Checked)
             Assert.Equal("0", gtxtC(inti).Text)
@@ -118,7 +122,7 @@ Public Class 定義変更Tests
         Next
 
         sub応答()
-        For Each key As Keys In {Keys.F2, Keys.F3, Keys.F5, Keys.F8, Keys.F9, Keys.F12}
+        For Each key As Keys In {Keys.F2, Keys.F3, Keys.F8, Keys.F9, Keys.F10, Keys.F12}
             sub押す(frm, key)
         Next
         Assert.Empty(gcolメッセージ)

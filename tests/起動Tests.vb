@@ -24,7 +24,7 @@ Public Class 起動Tests
         Assert.Equal("画像ファイル名 :", glblM(102).Text)
         Assert.Equal("102", gtxtC(102).Text)
 
-        Assert.Equal({1, 3, 5, 8, 9, 12}, Enumerable.Range(1, 24).Where(Function(i) frm.CntFP.mcntFPintF_FUNC(i)))
+        Assert.Equal({1, 3, 8, 9, 10, 12}, Enumerable.Range(1, 24).Where(Function(i) frm.CntFP.mcntFPintF_FUNC(i)))
         frm.Close()
     End Sub
 
