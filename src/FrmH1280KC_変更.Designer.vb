@@ -680,7 +680,7 @@ Partial Class FrmH1280KC_変更
         Me.lblM08.Location = New System.Drawing.Point(-4, 318)
         Me.lblM08.Name = "lblM08"
         Me.lblM08.Size = New System.Drawing.Size(90, 16)
-        Me.lblM08.TabIndex = C_F確定
+        Me.lblM08.TabIndex = 12
         Me.lblM08.Tag = "0"
         Me.lblM08.Text = "名称 :"
         Me.lblM08.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -912,7 +912,7 @@ Partial Class FrmH1280KC_変更
         Me.Label26.ForeColor = System.Drawing.Color.Blue
         Me.Label26.Location = New System.Drawing.Point(54, 165)
         Me.Label26.Name = "Label26"
-        Me.Label26.Size = New System.Drawing.Size(32, C_F確定)
+        Me.Label26.Size = New System.Drawing.Size(32, 12)
         Me.Label26.TabIndex = 40
         Me.Label26.Tag = "0"
         Me.Label26.Text = "対象"
@@ -926,7 +926,7 @@ Partial Class FrmH1280KC_変更
         Me.Label23.ForeColor = System.Drawing.Color.Blue
         Me.Label23.Location = New System.Drawing.Point(105, 165)
         Me.Label23.Name = "Label23"
-        Me.Label23.Size = New System.Drawing.Size(32, C_F確定)
+        Me.Label23.Size = New System.Drawing.Size(32, 12)
         Me.Label23.TabIndex = 41
         Me.Label23.Tag = "0"
         Me.Label23.Text = "列"
@@ -940,7 +940,7 @@ Partial Class FrmH1280KC_変更
         Me.Label24.ForeColor = System.Drawing.Color.Blue
         Me.Label24.Location = New System.Drawing.Point(142, 165)
         Me.Label24.Name = "Label24"
-        Me.Label24.Size = New System.Drawing.Size(52, C_F確定)
+        Me.Label24.Size = New System.Drawing.Size(52, 12)
         Me.Label24.TabIndex = 42
         Me.Label24.Tag = "0"
         Me.Label24.Text = "ＭＦﾁｪｯｸ"
@@ -954,7 +954,7 @@ Partial Class FrmH1280KC_変更
         Me.Label25.ForeColor = System.Drawing.Color.Blue
         Me.Label25.Location = New System.Drawing.Point(308, 165)
         Me.Label25.Name = "Label25"
-        Me.Label25.Size = New System.Drawing.Size(52, C_F確定)
+        Me.Label25.Size = New System.Drawing.Size(52, 12)
         Me.Label25.TabIndex = 49
         Me.Label25.Tag = "0"
         Me.Label25.Text = "ＭＦﾁｪｯｸ"
@@ -968,7 +968,7 @@ Partial Class FrmH1280KC_変更
         Me.Label27.ForeColor = System.Drawing.Color.Blue
         Me.Label27.Location = New System.Drawing.Point(267, 165)
         Me.Label27.Name = "Label27"
-        Me.Label27.Size = New System.Drawing.Size(36, C_F確定)
+        Me.Label27.Size = New System.Drawing.Size(36, 12)
         Me.Label27.TabIndex = 48
         Me.Label27.Tag = "0"
         Me.Label27.Text = "列"
@@ -982,7 +982,7 @@ Partial Class FrmH1280KC_変更
         Me.Label28.ForeColor = System.Drawing.Color.Blue
         Me.Label28.Location = New System.Drawing.Point(220, 165)
         Me.Label28.Name = "Label28"
-        Me.Label28.Size = New System.Drawing.Size(32, C_F確定)
+        Me.Label28.Size = New System.Drawing.Size(32, 12)
         Me.Label28.TabIndex = 47
         Me.Label28.Tag = "0"
         Me.Label28.Text = "対象"
@@ -1030,7 +1030,7 @@ Partial Class FrmH1280KC_変更
         Me.Label30.ForeColor = System.Drawing.Color.Blue
         Me.Label30.Location = New System.Drawing.Point(640, 165)
         Me.Label30.Name = "Label30"
-        Me.Label30.Size = New System.Drawing.Size(52, C_F確定)
+        Me.Label30.Size = New System.Drawing.Size(52, 12)
         Me.Label30.TabIndex = 56
         Me.Label30.Text = "ＭＦﾁｪｯｸ"
         Me.Label30.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1043,7 +1043,7 @@ Partial Class FrmH1280KC_変更
         Me.Label31.ForeColor = System.Drawing.Color.Blue
         Me.Label31.Location = New System.Drawing.Point(603, 165)
         Me.Label31.Name = "Label31"
-        Me.Label31.Size = New System.Drawing.Size(32, C_F確定)
+        Me.Label31.Size = New System.Drawing.Size(32, 12)
         Me.Label31.TabIndex = 55
         Me.Label31.Text = "列"
         Me.Label31.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1056,7 +1056,7 @@ Partial Class FrmH1280KC_変更
         Me.Label32.ForeColor = System.Drawing.Color.Blue
         Me.Label32.Location = New System.Drawing.Point(550, 165)
         Me.Label32.Name = "Label32"
-        Me.Label32.Size = New System.Drawing.Size(32, C_F確定)
+        Me.Label32.Size = New System.Drawing.Size(32, 12)
         Me.Label32.TabIndex = 54
         Me.Label32.Text = "対象"
         Me.Label32.TextAlign = System.Drawing.ContentAlignment.MiddleRight

@@ -9,7 +9,7 @@ Partial Class FrmH1280KC_変更
         '
         'Label34
         '
-        Me.Label34.Size = New System.Drawing.Size(52, C_F確定)
+        Me.Label34.Size = New System.Drawing.Size(52, 12)
         Me.Label34.TabIndex = 63
         Me.Label34.Tag = "0"
         Me.Label34.Text = "ＭＦﾁｪｯｸ"
@@ -23,7 +23,7 @@ Partial Class FrmH1280KC_変更
         Me.Label35.ForeColor = System.Drawing.Color.Blue
         Me.Label35.Location = New System.Drawing.Point(431, 165)
         Me.Label35.Name = "Label35"
-        Me.Label35.Size = New System.Drawing.Size(38, C_F確定)
+        Me.Label35.Size = New System.Drawing.Size(38, 12)
         Me.Label35.TabIndex = 62
         Me.Label35.Tag = "0"
         Me.Label35.Text = "列"
@@ -37,7 +37,7 @@ Partial Class FrmH1280KC_変更
         Me.Label36.ForeColor = System.Drawing.Color.Blue
         Me.Label36.Location = New System.Drawing.Point(386, 165)
         Me.Label36.Name = "Label36"
-        Me.Label36.Size = New System.Drawing.Size(32, C_F確定)
+        Me.Label36.Size = New System.Drawing.Size(32, 12)
         Me.Label36.TabIndex = 61
         Me.Label36.Tag = "0"
         Me.Label36.Text = "対象"
@@ -865,7 +865,7 @@ Partial Class FrmH1280KC_変更
         Me.ChkM03.Location = New System.Drawing.Point(142, 200)
         Me.ChkM03.Name = "ChkM03"
         Me.ChkM03.Size = New System.Drawing.Size(15, 14)
-        Me.ChkM03.TabIndex = C_F確定
+        Me.ChkM03.TabIndex = 12
         Me.ChkM03.Tag = "0"
         Me.ChkM03.UseVisualStyleBackColor = True
         '

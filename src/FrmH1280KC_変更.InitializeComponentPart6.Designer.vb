@@ -326,7 +326,7 @@ Partial Class FrmH1280KC_変更
         Me.Label4.ForeColor = System.Drawing.Color.Blue
         Me.Label4.Location = New System.Drawing.Point(806, 165)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(52, C_F確定)
+        Me.Label4.Size = New System.Drawing.Size(52, 12)
         Me.Label4.TabIndex = 358
         Me.Label4.Text = "ＭＦﾁｪｯｸ"
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -339,7 +339,7 @@ Partial Class FrmH1280KC_変更
         Me.Label5.ForeColor = System.Drawing.Color.Blue
         Me.Label5.Location = New System.Drawing.Point(769, 165)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(32, C_F確定)
+        Me.Label5.Size = New System.Drawing.Size(32, 12)
         Me.Label5.TabIndex = 357
         Me.Label5.Text = "列"
         Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -352,7 +352,7 @@ Partial Class FrmH1280KC_変更
         Me.Label6.ForeColor = System.Drawing.Color.Blue
         Me.Label6.Location = New System.Drawing.Point(718, 165)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(32, C_F確定)
+        Me.Label6.Size = New System.Drawing.Size(32, 12)
         Me.Label6.TabIndex = 356
         Me.Label6.Text = "対象"
         Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleRight

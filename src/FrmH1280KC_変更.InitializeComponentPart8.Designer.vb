@@ -204,7 +204,7 @@ Partial Class FrmH1280KC_変更
         Me.Label8.ForeColor = System.Drawing.Color.Blue
         Me.Label8.Location = New System.Drawing.Point(967, 165)
         Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(52, C_F確定)
+        Me.Label8.Size = New System.Drawing.Size(52, 12)
         Me.Label8.TabIndex = 489
         Me.Label8.Text = "ＭＦﾁｪｯｸ"
         Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -217,7 +217,7 @@ Partial Class FrmH1280KC_変更
         Me.Label9.ForeColor = System.Drawing.Color.Blue
         Me.Label9.Location = New System.Drawing.Point(929, 165)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(32, C_F確定)
+        Me.Label9.Size = New System.Drawing.Size(32, 12)
         Me.Label9.TabIndex = 488
         Me.Label9.Text = "列"
         Me.Label9.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -230,7 +230,7 @@ Partial Class FrmH1280KC_変更
         Me.Label10.ForeColor = System.Drawing.Color.Blue
         Me.Label10.Location = New System.Drawing.Point(876, 165)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(32, C_F確定)
+        Me.Label10.Size = New System.Drawing.Size(32, 12)
         Me.Label10.TabIndex = 487
         Me.Label10.Text = "対象"
         Me.Label10.TextAlign = System.Drawing.ContentAlignment.MiddleRight

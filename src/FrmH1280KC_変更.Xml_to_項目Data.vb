@@ -76,9 +76,7 @@ Partial Public Class FrmH1280KC_変更
         Call sub各項目定義変換処理(strSplitWk, 11)
 
         strSplitWk = Split(hXml画面定義.Xml品番, ",")
-        ' This slot number comes from the constant C_F確定 rather than a literal like its
-        ' neighbours, so changing that constant moves this definition to another slot.
-        Call sub各項目定義変換処理(strSplitWk, C_F確定)
+        Call sub各項目定義変換処理(strSplitWk, 12)
 
         strSplitWk = Split(hXml画面定義.Xmlカラー, ",")
         Call sub各項目定義変換処理(strSplitWk, 13)

@@ -21,11 +21,7 @@ Partial Public Class FrmH1280KC_変更
         glblM(9) = lblM09
         glblM(10) = lblM10
         glblM(11) = lblM11
-        ' Slot 12 is written through C_F確定 rather than a literal 12, because the common routine
-        ' finds the confirm control at that index. If C_F確定 is ever not 12, slot 12 stays empty
-        ' and the slot it names is overwritten by lblM12. The same applies to the other three
-        ' lists.
-        glblM(C_F確定) = lblM12
+        glblM(12) = lblM12
         glblM(13) = lblM13
         glblM(14) = lblM14
         glblM(15) = lblM15
@@ -166,9 +162,7 @@ Partial Public Class FrmH1280KC_変更
         gChkT(9) = ChkT09
         gChkT(10) = ChkT10
         gChkT(11) = ChkT11
-        ' This uses the C_F確定 index again; it must match the label list so the confirm row's
-        ' controls share one slot.
-        gChkT(C_F確定) = ChkT12
+        gChkT(12) = ChkT12
         gChkT(13) = ChkT13
         gChkT(14) = ChkT14
         gChkT(15) = ChkT15
@@ -306,9 +300,7 @@ Partial Public Class FrmH1280KC_変更
         gtxtC(9) = TxtC09
         gtxtC(10) = TxtC10
         gtxtC(11) = TxtC11
-        ' This follows the same C_F確定 rule as the other lists; a different value would leave slot
-        ' 12 unset here as well.
-        gtxtC(C_F確定) = TxtC12
+        gtxtC(12) = TxtC12
         gtxtC(13) = TxtC13
         gtxtC(14) = TxtC14
         gtxtC(15) = TxtC15
@@ -444,9 +436,7 @@ Partial Public Class FrmH1280KC_変更
         gchkM(9) = ChkM09
         gchkM(10) = ChkM10
         gchkM(11) = ChkM11
-        ' The C_F確定 rule applies here too, keeping the item-name checkbox in the same slot as its
-        ' label, change checkbox and flag box.
-        gchkM(C_F確定) = ChkM12
+        gchkM(12) = ChkM12
         gchkM(13) = ChkM13
         gchkM(14) = ChkM14
         gchkM(15) = ChkM15

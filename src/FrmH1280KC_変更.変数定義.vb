@@ -40,5 +40,6 @@ Partial Public Class FrmH1280KC_変更
     Const C_F初期化 As Integer = 10
     Const C_F読込 As Integer = 8
     Const C_F書出 As Integer = 9
+    Const C_F確定 As Integer = 12
 
 End Class

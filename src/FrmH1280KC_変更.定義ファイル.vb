@@ -13,8 +13,6 @@ Partial Public Class FrmH1280KC_変更
     Public mstrXml画面定義_File As String
     Public hXml画面定義 As XmlData
 
-    Private Const C_F確定 As Integer = 12
-
     Private Sub SubXml書出し_Set()
         Dim mintI, mintLen As Integer
         Dim strWork As String
@@ -52,9 +50,7 @@ Partial Public Class FrmH1280KC_変更
         SubXML_1line_Item(hXml画面定義.Xmlメーカー, 9)
         SubXML_1line_Item(hXml画面定義.Xmlクラス, 10)
         SubXML_1line_Item(hXml画面定義.Xmlレポ, 11)
-        ' The value of C_F確定 is what places 品番 at row 12. Changing the constant moves this line to
-        ' another row.
-        SubXML_1line_Item(hXml画面定義.Xml品番, C_F確定)
+        SubXML_1line_Item(hXml画面定義.Xml品番, 12)
         SubXML_1line_Item(hXml画面定義.Xmlカラー, 13)
         SubXML_1line_Item(hXml画面定義.Xmlサイズ, 14)
         SubXML_1line_Item(hXml画面定義.Xml税売上, 15)

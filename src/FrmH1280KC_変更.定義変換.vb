@@ -130,9 +130,7 @@ Partial Public Class FrmH1280KC_変更
             .mstrHeaderNm9 = strData(9)  'ヘッダータイトル名称 
             .mstrHeaderNm10 = strData(10) 'ヘッダータイトル名称 
             .mstrHeaderNm11 = strData(11) 'ヘッダータイトル名称 
-            ' C_F確定 is 12, so this reads field 12 like the lines around it; changing that
-            ' constant would move this header too.
-            .mstrHeaderNm12 = strData(C_F確定) 'ヘッダータイトル名称 
+            .mstrHeaderNm12 = strData(12) 'ヘッダータイトル名称 
             .mstrHeaderNm13 = strData(13) 'ヘッダータイトル名称 
             .mstrHeaderNm14 = strData(14) 'ヘッダータイトル名称 
             .mstrHeaderNm15 = strData(15) 'ヘッダータイトル名称 
