@@ -21,29 +21,29 @@ Partial Public Class FrmH1280KC_変更
         '' Function名の設定 F1～F12
         CntFP.mcntFPintF_FUNC(0) = True
 
-        CntFP.mcntFPintF_FUNC(1) = True
-        CntFP.mcntFPstrL_NAME(1) = "F1"
-        CntFP.mcntFPstrB_NAME(1) = "戻る"
-        CntFP.mcntFPcolBColor(1) = Color.LightCoral
-        CntFP.mcntFPcolFColor(1) = Color.Black
+        CntFP.mcntFPintF_FUNC(C_F戻る) = True
+        CntFP.mcntFPstrL_NAME(C_F戻る) = "F1"
+        CntFP.mcntFPstrB_NAME(C_F戻る) = "戻る"
+        CntFP.mcntFPcolBColor(C_F戻る) = Color.LightCoral
+        CntFP.mcntFPcolFColor(C_F戻る) = Color.Black
 
-        CntFP.mcntFPintF_FUNC(3) = True
-        CntFP.mcntFPstrL_NAME(3) = "F3"
-        CntFP.mcntFPstrB_NAME(3) = "中止"
-        CntFP.mcntFPcolBColor(3) = Color.LightPink
-        CntFP.mcntFPcolFColor(3) = Color.Red
+        CntFP.mcntFPintF_FUNC(C_F中止) = True
+        CntFP.mcntFPstrL_NAME(C_F中止) = "F3"
+        CntFP.mcntFPstrB_NAME(C_F中止) = "中止"
+        CntFP.mcntFPcolBColor(C_F中止) = Color.LightPink
+        CntFP.mcntFPcolFColor(C_F中止) = Color.Red
 
-        CntFP.mcntFPintF_FUNC(8) = True
-        CntFP.mcntFPstrL_NAME(8) = "F8"
-        CntFP.mcntFPstrB_NAME(8) = "読込"
-        CntFP.mcntFPcolBColor(8) = gcolB新規
-        CntFP.mcntFPcolFColor(8) = gcolF新規
+        CntFP.mcntFPintF_FUNC(C_F読込) = True
+        CntFP.mcntFPstrL_NAME(C_F読込) = "F8"
+        CntFP.mcntFPstrB_NAME(C_F読込) = "読込"
+        CntFP.mcntFPcolBColor(C_F読込) = gcolB新規
+        CntFP.mcntFPcolFColor(C_F読込) = gcolF新規
 
-        CntFP.mcntFPintF_FUNC(9) = True
-        CntFP.mcntFPstrL_NAME(9) = "F9"
-        CntFP.mcntFPstrB_NAME(9) = "書出"
-        CntFP.mcntFPcolBColor(9) = gcolB削除
-        CntFP.mcntFPcolFColor(9) = gcolF削除
+        CntFP.mcntFPintF_FUNC(C_F書出) = True
+        CntFP.mcntFPstrL_NAME(C_F書出) = "F9"
+        CntFP.mcntFPstrB_NAME(C_F書出) = "書出"
+        CntFP.mcntFPcolBColor(C_F書出) = gcolB削除
+        CntFP.mcntFPcolFColor(C_F書出) = gcolF削除
 
         CntFP.mcntFPintF_FUNC(C_F初期化) = True
         CntFP.mcntFPstrL_NAME(C_F初期化) = "F10"
@@ -72,9 +72,8 @@ Partial Public Class FrmH1280KC_変更
 
         Select Case e.KeyCode
             Case Keys.F1 To Keys.F12
-                ' Keys.F1 is 112, so subtracting 111 gives the panel slot: F1 (112) becomes 1 and
-                ' F12 (123) becomes 12.
-                CntFP.cntFkey_Down_Chk(e.KeyCode - 111)
+                ' F1 becomes panel slot 1 and F12 slot 12.
+                CntFP.cntFkey_Down_Chk(e.KeyCode - Keys.F1 + 1)
             Case Keys.Up
                 ' The Up key wraps from row 2 to row 74, and the Down key wraps from row
                 ' 74 back to row 2.
@@ -112,16 +111,16 @@ Partial Public Class FrmH1280KC_変更
 
         Select Case e
 
-            Case 1  '  WF_F01 戻
+            Case C_F戻る  '  WF_F01 戻
                 gblnSetFlag = False
                 Me.Close()
-            Case 3  '  WF_F03
+            Case C_F中止  '  WF_F03
                 ' F3 reloads the screen from the stored definition, which discards unsaved edits.
                 sub定義_Disp()
-            Case 8  '  WF_F08 読込
+            Case C_F読込  '  WF_F08 読込
                 bln処理結果 = Fnc定義検索処理_Main()
                 Me.Refresh()
-            Case 9  '  WF_F09 書出
+            Case C_F書出  '  WF_F09 書出
                 bln処理結果 = Fnc定義書出処理_Main()
                 Me.Refresh()
             Case C_F初期化  '  WF_F10
@@ -206,18 +205,18 @@ Partial Public Class FrmH1280KC_変更
         ' Read-only mode leaves only F1 active.
         If (gblnRead_only = True) Then
             '戻るのみ
-            Fkey(1) = True
-            Fkey(3) = False
+            Fkey(C_F戻る) = True
+            Fkey(C_F中止) = False
             Fkey(C_F初期化) = False
-            Fkey(8) = False      '' 読込
-            Fkey(9) = False      '' 書出
+            Fkey(C_F読込) = False      '' 読込
+            Fkey(C_F書出) = False      '' 書出
             Fkey(C_F確定) = False
         Else
-            Fkey(1) = True
-            Fkey(3) = True
+            Fkey(C_F戻る) = True
+            Fkey(C_F中止) = True
             Fkey(C_F初期化) = True
-            Fkey(8) = True      '' 読込
-            Fkey(9) = True      '' 書出
+            Fkey(C_F読込) = True      '' 読込
+            Fkey(C_F書出) = True      '' 書出
             Fkey(C_F確定) = True
         End If
 
