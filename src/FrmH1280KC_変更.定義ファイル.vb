@@ -14,10 +14,7 @@ Partial Public Class FrmH1280KC_変更
     Public hXml画面定義 As XmlData
 
     Private Sub SubXml書出し_Set()
-        Dim mintI, mintLen As Integer
         Dim strWork As String
-
-        mintLen = 74
 
         ' Padding with 50 spaces guarantees at least 50 bytes, so the cut to 50 bytes never runs
         ' past the end. For example, "ABC" becomes 53 bytes and 50 are kept.
@@ -170,22 +167,15 @@ Partial Public Class FrmH1280KC_変更
     ''' in the definition record.
     ''' </summary>
     Private Function Fnc文字列(strdata As String, intI As Integer) As String
-        Dim ByteMikan As Integer
         Dim ec As System.Text.Encoding
         Dim buffer() As Byte
-        Dim mstr As String
-
-        mstr = ""
 
         ec = System.Text.Encoding.GetEncoding("shift_jis")
-        ByteMikan = ec.GetByteCount(strdata)
         buffer = ec.GetBytes(strdata)
         ' The limit counts Shift_JIS bytes, not characters, so a full-width character takes two.
         ' For example, a name of 25 full-width characters fills all 50 bytes. GetString throws if
         ' intI exceeds the byte count, which is why callers pad with spaces first.
-        mstr = ec.GetString(buffer, 0, intI)
-
-        Return mstr
+        Return ec.GetString(buffer, 0, intI)
 
     End Function
 
@@ -195,13 +185,13 @@ Partial Public Class FrmH1280KC_変更
     ''' Because strName is ByRef, the new line is written back into the definition property.
     ''' </summary>
     Private Sub SubXML_1line_Head(ByRef strName As String)
-        Dim mintI As Integer
+        Dim intI As Integer
         Dim strWork As String
 
         strWork = mstrdata(0) & ","
 
-        For mintI = 1 To 7
-            strWork = strWork & mstrdata(mintI) & ","
+        For intI = 1 To 7
+            strWork = strWork & mstrdata(intI) & ","
         Next
 
         strName = strWork & ","
@@ -317,7 +307,6 @@ Partial Public Class FrmH1280KC_変更
     ''' chosen name does not fit the expected pattern.
     ''' </summary>
     Private Function fnc定義_Read_File_Get() As Integer
-        Dim strFName As String
         Dim strWork As String
         Dim intPos As Integer
         Dim intStatus As Integer = 0
@@ -341,9 +330,6 @@ Partial Public Class FrmH1280KC_変更
             .ShowReadOnly = True                                    '[読み取り専用ファイルとして開く]チェックボックスを表示する
             .ReadOnlyChecked = True                                 'デフォルトで[読み取り専用ファイルとして開く]チェックボックスをオンにする
             If .ShowDialog() = Windows.Forms.DialogResult.OK Then
-
-                strFName = System.IO.Path.GetFileNameWithoutExtension(.FileName)
-
 
                 If gobjCommDB.mstrCSV_Raed_Name <> Nothing Then
                     intPos = .FileName.LastIndexOf(System.IO.Path.DirectorySeparatorChar)   'フォルダ名を除外するため、右より区切り文字の位置を求める

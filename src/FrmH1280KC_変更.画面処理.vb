@@ -107,8 +107,6 @@ Partial Public Class FrmH1280KC_変更
     '*** 中止終了 ************************************************************************************
     Private Sub CntFP_cntFkey_Down(ByVal e As Integer) Handles CntFP.cntFkey_Down
 
-        Dim bln処理結果 As Boolean
-
         Select Case e
 
             Case C_F戻る  '  WF_F01 戻
@@ -118,10 +116,10 @@ Partial Public Class FrmH1280KC_変更
                 ' F3 reloads the screen from the stored definition, which discards unsaved edits.
                 sub定義_Disp()
             Case C_F読込  '  WF_F08 読込
-                bln処理結果 = Fnc定義検索処理_Main()
+                Fnc定義検索処理_Main()
                 Me.Refresh()
             Case C_F書出  '  WF_F09 書出
-                bln処理結果 = Fnc定義書出処理_Main()
+                Fnc定義書出処理_Main()
                 Me.Refresh()
             Case C_F初期化  '  WF_F10
                 sub初期化_Disp()
@@ -456,8 +454,6 @@ Partial Public Class FrmH1280KC_変更
         Dim intReply As Integer
         Dim intFunc_Return As Integer
         Dim strFileNm As String 'ファイル名
-        Dim strDirNm As String  'フォルダ
-        Dim strFileName As String 'ファイルNm
         Dim strFilePath As String 'パス
 
         intFunc_Return = 0
@@ -478,8 +474,6 @@ Partial Public Class FrmH1280KC_変更
             End If
             If .ShowDialog() = Windows.Forms.DialogResult.OK Then
                 '出力ファイル名取得
-
-                strFileName = System.IO.Path.GetFileNameWithoutExtension(.FileName)
 
                 If gobjCommDB.mstrCSV_Write_Name = vbNullString Then
 
@@ -521,7 +515,6 @@ Partial Public Class FrmH1280KC_変更
 
     Private Function Fnc定義_File_write(ByVal strFile As String) As Boolean
         Dim swXmlFile As System.IO.StreamWriter
-        Dim blnRtn As Boolean = True
 
         SubXml書出し_Set()
 
@@ -539,7 +532,7 @@ Partial Public Class FrmH1280KC_変更
 
         ' This always returns True; a write error is raised as an exception rather than returned
         ' as False.
-        Return blnRtn
+        Return True
     End Function
 
 #End Region
