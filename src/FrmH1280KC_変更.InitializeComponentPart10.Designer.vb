@@ -111,7 +111,7 @@ Partial Class FrmH1280KC_変更
         Me.Controls.Add(Me.ChkT30)
         Me.Controls.Add(Me.ChkM29)
         Me.Controls.Add(Me.ChkT29)
-        Me.Controls.Add(Me.CheckBox28)
+        Me.Controls.Add(Me.ChkM28)
         Me.Controls.Add(Me.ChkT28)
         Me.Controls.Add(Me.ChkM27)
         Me.Controls.Add(Me.ChkT27)

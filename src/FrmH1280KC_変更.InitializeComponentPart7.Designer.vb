@@ -938,16 +938,16 @@ Partial Class FrmH1280KC_変更
         Me.ChkM105.UseVisualStyleBackColor = True
         Me.ChkM105.Visible = False
         '
-        'chkT105
+        'ChkT105
         '
-        Me.chkT105.AutoSize = True
-        Me.chkT105.Location = New System.Drawing.Point(755, 422)
-        Me.chkT105.Name = "chkT105"
-        Me.chkT105.Size = New System.Drawing.Size(15, 14)
-        Me.chkT105.TabIndex = 459
-        Me.chkT105.Tag = "0"
-        Me.chkT105.UseVisualStyleBackColor = True
-        Me.chkT105.Visible = False
+        Me.ChkT105.AutoSize = True
+        Me.ChkT105.Location = New System.Drawing.Point(755, 422)
+        Me.ChkT105.Name = "ChkT105"
+        Me.ChkT105.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT105.TabIndex = 459
+        Me.ChkT105.Tag = "0"
+        Me.ChkT105.UseVisualStyleBackColor = True
+        Me.ChkT105.Visible = False
         '
         'lblM105
         '
@@ -989,16 +989,16 @@ Partial Class FrmH1280KC_変更
         Me.txtC106.Text = "123"
         Me.txtC106.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Chkm106
+        'ChkM106
         '
-        Me.Chkm106.AutoSize = True
-        Me.Chkm106.Location = New System.Drawing.Point(806, 442)
-        Me.Chkm106.Name = "Chkm106"
-        Me.Chkm106.Size = New System.Drawing.Size(15, 14)
-        Me.Chkm106.TabIndex = 465
-        Me.Chkm106.Tag = "0"
-        Me.Chkm106.UseVisualStyleBackColor = True
-        Me.Chkm106.Visible = False
+        Me.ChkM106.AutoSize = True
+        Me.ChkM106.Location = New System.Drawing.Point(806, 442)
+        Me.ChkM106.Name = "ChkM106"
+        Me.ChkM106.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM106.TabIndex = 465
+        Me.ChkM106.Tag = "0"
+        Me.ChkM106.UseVisualStyleBackColor = True
+        Me.ChkM106.Visible = False
         '
         'ChkT106
         '

@@ -255,9 +255,7 @@ Partial Public Class FrmH1280KC_変更
         gChkT(102) = ChkT102
         gChkT(103) = ChkT103
         gChkT(104) = ChkT104
-        ' Visual Basic identifiers are case-insensitive, so chkT105 refers to the same control
-        ' name regardless of casing. Only the index decides which slot it fills.
-        gChkT(105) = chkT105
+        gChkT(105) = ChkT105
         gChkT(106) = ChkT106
         gChkT(107) = ChkT107
         gChkT(108) = ChkT108
@@ -393,8 +391,6 @@ Partial Public Class FrmH1280KC_変更
         gtxtC(102) = TxtC102
         gtxtC(103) = TxtC103
         gtxtC(104) = TxtC104
-        ' Lower-case txtC names from here on bind by the same case-insensitive rule, so only the
-        ' index number matters for alignment.
         gtxtC(105) = txtC105
         gtxtC(106) = txtC106
         gtxtC(107) = TxtC107
@@ -452,9 +448,7 @@ Partial Public Class FrmH1280KC_変更
         gchkM(25) = ChkM25
         gchkM(26) = ChkM26
         gchkM(27) = ChkM27
-        ' Slot 28 takes CheckBox28, whose name breaks the ChkM pattern. The slot number is what
-        ' ties it to row 28, so renaming the control needs this line changed to match.
-        gchkM(28) = CheckBox28
+        gchkM(28) = ChkM28
         gchkM(29) = ChkM29
         gchkM(30) = ChkM30
         gchkM(31) = ChkM31
@@ -532,9 +526,7 @@ Partial Public Class FrmH1280KC_変更
         gchkM(103) = ChkM103
         gchkM(104) = ChkM104
         gchkM(105) = ChkM105
-        ' Chkm106 binds to slot 106 under the same case-insensitive rule as the other odd-cased
-        ' names.
-        gchkM(106) = Chkm106
+        gchkM(106) = ChkM106
         gchkM(107) = ChkM107
         gchkM(108) = ChkM108
         gchkM(109) = ChkM109

@@ -10,10 +10,10 @@ Partial Class FrmH1280KC_変更
     Friend WithEvents lblM104 As System.Windows.Forms.Label
     Friend WithEvents txtC105 As NnsTextBox.NnsTextBox
     Friend WithEvents ChkM105 As System.Windows.Forms.CheckBox
-    Friend WithEvents chkT105 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkT105 As System.Windows.Forms.CheckBox
     Friend WithEvents lblM105 As System.Windows.Forms.Label
     Friend WithEvents txtC106 As NnsTextBox.NnsTextBox
-    Friend WithEvents Chkm106 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkM106 As System.Windows.Forms.CheckBox
     Friend WithEvents ChkT106 As System.Windows.Forms.CheckBox
     Friend WithEvents lblM106 As System.Windows.Forms.Label
     Friend WithEvents TxtC107 As NnsTextBox.NnsTextBox

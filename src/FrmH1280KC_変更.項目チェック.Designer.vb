@@ -53,7 +53,7 @@ Partial Class FrmH1280KC_変更
     Friend WithEvents ChkT30 As System.Windows.Forms.CheckBox
     Friend WithEvents ChkM29 As System.Windows.Forms.CheckBox
     Friend WithEvents ChkT29 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox28 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkM28 As System.Windows.Forms.CheckBox
     Friend WithEvents ChkT28 As System.Windows.Forms.CheckBox
     Friend WithEvents ChkM27 As System.Windows.Forms.CheckBox
     Friend WithEvents ChkT27 As System.Windows.Forms.CheckBox
